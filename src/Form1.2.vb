@@ -111,7 +111,7 @@ Partial Public Class Form1
         If sMessage <> Nothing Then
             LabelConnected.Text = sMessage
         Else
-            LabelConnected.Text = "Connected"
+            LabelConnected.Text = IIf(bConnected, "Connected", "Disconnected")
         End If
     End Sub
     Private Function getYellowSettings()

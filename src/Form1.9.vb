@@ -76,4 +76,19 @@ Partial Public Class Form1
 
     Public Delegate Sub enableMeDelegate(ByVal abilita As Boolean, ByVal src As Control)
 
+    ''' <summary>
+    ''' Abilita o disabilita src; senza src i pannelli di lavoro della finestra, non il pannello
+    ''' di attesa.
+    ''' </summary>
+    Public Sub enableMe(ByVal abilita As Boolean, Optional ByVal src As Control = Nothing)
+        If Me.InvokeRequired Then
+            Me.Invoke(New enableMeDelegate(AddressOf enableMe), abilita, src)
+        ElseIf src Is Nothing Then
+            Panel2.Enabled = abilita
+            PanelConf.Enabled = abilita
+        Else
+            src.Enabled = abilita
+        End If
+    End Sub
+
 End Class
