@@ -112,11 +112,13 @@ Partial Public Class Form1
                             ''VERIFY FAILED
                             If typeagg = 0 Then AT.RDW_Command(nodestring & "F91", New String("F"c, 512), 0, True)
                             If typeagg = 1 Then AT.RDW_Command(nodestring & "F92", New String("F"c, 512), 0, True)
+                            logLines.ForEach(AddressOf outputFile.WriteLine)
                             Return -1
                         End If
                         buono -= 1
                     End While
                 Next
+                logLines.ForEach(AddressOf outputFile.WriteLine)
             End Using
             Return 1
         Catch ex As Exception
@@ -377,6 +379,7 @@ exitload:
         Catch ex As Exception
             MsgBox("errorre")
         End Try
+        enableMe(True)
     End Sub
     ''' <summary>
     ''' Clicking the text box both picks the file and starts the load at once.
