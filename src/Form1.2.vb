@@ -628,6 +628,23 @@ Partial Public Class Form1
     End Sub
 
 
+    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
+        MsgBox(Me.Text & vbCrLf & "Unità: " & LabelInfo.Text, MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
+        MsgBox("1. Scegliere la porta seriale e premere Connect." & vbCrLf &
+               "2. Scegliere il radar: Leggi legge le impostazioni dall'unità, Scrivi le salva." & vbCrLf &
+               "3. Modalità avanzata mostra tutte le attivazioni e i relè." & vbCrLf &
+               "4. Configura Corsia disegna la zona: Edit permette di trascinare i vertici." & vbCrLf &
+               "5. Input Output Status mostra ingressi e relè e carica il firmware.", MsgBoxStyle.Information)
+    End Sub
+
+    Private Sub PictureBoxAt_Click(sender As Object, e As EventArgs) Handles PictureBoxAt.Click
+        Dim comando As String = InputBox("Comando da inviare, senza AT (es. R00)")
+        If comando <> "" Then MsgBox(AT.RDW_Command(comando, "", "", False, False, "", 3000, -1))
+    End Sub
+
     Private Sub BtnDisconnetti_Click(sender As Object, e As EventArgs) Handles BtnDisconnetti.Click
         AT.DisconnessioneDispositivo()
         LabelConnected.ForeColor = Color.FromName("DarkRed")

@@ -211,6 +211,14 @@ Partial Public Class Form1
 
     End Sub
 
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        ' "Disattiva tutti": every box of the "Attivazione Relè" table is cleared.
+        For Each box As CheckBox In TableLayoutPanel17.Controls.OfType(Of CheckBox)()
+            box.Checked = False
+        Next
+        touched = True
+    End Sub
+
     'Settaggio standard allarme Avvisi
     Private Sub TrackBarWarning_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarWarning.ValueChanged
         LabelRadarAvvisoDistanze.Visible = False
@@ -415,7 +423,7 @@ Partial Public Class Form1
         ButtonReadRadar_Click(sender, e)
     End Sub
 
-    Private Sub CkbRadarRL1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CkbRadarRedSemaforo.CheckedChanged, CkbRadarRedBuzzer.CheckedChanged, CkbRadarRedRL3.CheckedChanged, CkbRadarRedRL2.CheckedChanged, CkbRadarRedRL1.CheckedChanged, CkbRadarSemaforo.CheckedChanged, CkbRadarBuzzer.CheckedChanged, CkbRadarRL3.CheckedChanged, CkbRadarRL2.CheckedChanged, CkbRadarRL1.CheckedChanged
+    Private Sub CkbRadarRL1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CkbRadarRedSemaforo.CheckedChanged, CkbRadarRedBuzzer.CheckedChanged, CkbRadarRedRL3.CheckedChanged, CkbRadarRedRL2.CheckedChanged, CkbRadarRedRL1.CheckedChanged, CkbRadarSemaforo.CheckedChanged, CkbRadarBuzzer.CheckedChanged, CkbRadarRL3.CheckedChanged, CkbRadarRL2.CheckedChanged, CkbRadarRL1.CheckedChanged, CheckBoxTorretta.CheckedChanged
         touched = True
     End Sub
 
@@ -454,17 +462,25 @@ Partial Public Class Form1
             ' M pressed again.
             hotkeyE = False : HotkeyM = False
 
-            ' The entered text must match exactly, case-sensitive. A cancelled box returns an
-            ' empty string and is refused like any wrong entry.
-            If InputBox("").Equals("Belrabex") Then
-                showNodiBox()
-
-            Else
-                MsgBox("Access denied")
-            End If
+            chiediPassword()
 
         End If
 
+    End Sub
+
+    Private Sub chiediPassword()
+        ' The entered text must match exactly, case-sensitive. A cancelled box returns an
+        ' empty string and is refused like any wrong entry.
+        If InputBox("").Equals("Belrabex") Then
+            showNodiBox()
+
+        Else
+            MsgBox("Access denied")
+        End If
+    End Sub
+
+    Private Sub PictureBoxUnlock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxUnlock.Click
+        chiediPassword()
     End Sub
 
 #End Region
