@@ -41,7 +41,7 @@ Partial Public Class Form1
                     somma += buffer(j)
                     somma += buffer(j + 1) * 256
                     somma += buffer(j + 2) * 65536
-                    somma += buffer(j + 3) * 16777216
+                    somma += buffer(j + 3) * 16777216L
                 Next
                 ' The negated sum goes into bytes 28 to 31 so the nine words then add to zero
                 ' modulo 2^32. Example: if the words sum to 0x100, somma is -256 and bytes 28 to
