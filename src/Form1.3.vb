@@ -297,10 +297,10 @@ Partial Public Class Form1
     Public Sub scriviModoSpecchio(ByVal radarIndex, ByVal bInverted)
         Select Case radarIndex
             Case 0
-                radarSetts.RadarBackInverse = bInverted
+                radarSetts.RadarBackInverse = Math.Abs(CInt(bInverted))
 
             Case 1
-                radarSetts.RadarFrontInverse = bInverted
+                radarSetts.RadarFrontInverse = Math.Abs(CInt(bInverted))
 
             Case 2
             Case 3
