@@ -1,3 +1,4 @@
+Imports System.Diagnostics
 Imports System.Drawing
 Imports System.Reflection
 
@@ -94,6 +95,24 @@ Public Class CorsiaTests
                        Assert.InRange(CInt(Unita("R07", Rossi + 5)), atteso - 1, atteso + 1)
                        Assert.Equal("100", Unita("R07", Rossi + 4))
                        f.CheckBoxEditRadar.Checked = False
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Sub LaSequenzaDiTastiConLaPasswordMostraINodi()
+        SuFinestra(Sub(f)
+                       ApriCorsia(f, 200, 100, 0)
+                       f.GroupBox33.Visible = False
+                       For Each password In {"sbagliata", "Belrabex"}
+                           Rispondi(password, "OK")
+                           f.Activate()
+                           f.ButtonLeggiCorsia.Focus()
+                           Dim tasti = Process.Start("xdotool", "key --delay 100 ctrl+alt+e ctrl+alt+m ctrl+alt+p")
+                           Dim attesi() As String = If(password = "Belrabex", {""}, {"", "Access denied"})
+                           Assert.True(Attendi(Function() tasti.HasExited AndAlso Messaggi.Count = attesi.Length))
+                           Assert.Equal(attesi, Messaggi)
+                           Assert.Equal(password = "Belrabex", f.GroupBox33.Visible)
+                       Next
                    End Sub)
     End Sub
 

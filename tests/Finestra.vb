@@ -41,6 +41,9 @@ Module Finestra
                          End If
                          Dim f As Form1 = Anticollisione_Client.My.MyProject.Forms.Form1
                          If Not f.Visible Then f.Show()
+                         ' Every test starts on the first tab, as a click on it would leave the others.
+                         f.TabControl2.Focus()
+                         f.TabControl2.SelectedTab = f.TabPage10
                          Application.DoEvents()
                          azione(f)
                          Application.DoEvents()

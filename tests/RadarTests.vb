@@ -39,6 +39,10 @@ Public Class RadarTests
                            Assert.False(f.GroupboxRadarError.Visible)
                        Next
                        Assert.Empty(Messaggi)
+                       ' The advanced view shows the same mirror setting: Radar A "A specchio".
+                       f.CheckBoxAvanzateRadar.Checked = True
+                       Assert.Equal({1, 0}, {f.ComboBoxPosRadarBack.SelectedIndex, f.ComboBoxPosRadarFront.SelectedIndex})
+                       f.CheckBoxAvanzateRadar.Checked = False
                    End Sub)
     End Sub
 
