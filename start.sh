@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Starts the program against the unit's stand-in: socat puts the stand-in behind /dev/ttyUSB0
 # (its memory kept in stubs/memoria.bin), then the program runs with mono on $DISPLAY.
-# Optional arguments go to the stand-in, e.g. io="1|0|0|0|0|1|0" or modello="ETSDN 0200".
+# Optional arguments go to the stand-in, e.g. io="1|0|0|0|0|1|0" (inputs and relays).
 set -e
 cd "$(dirname "$0")"
 source stubs/prepara.sh
