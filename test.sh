@@ -7,9 +7,9 @@ cd "$(dirname "$0")"
 source stubs/prepara.sh
 pids=()
 trap 'kill "${pids[@]}" 2>/dev/null' EXIT
-export UNITA_MEMORIA="$PWD/stubs/bin/memoria-test.bin"
-rm -f "$UNITA_MEMORIA"
-socat pty,raw,echo=0,link=/dev/ttyUSB5 EXEC:"mono $UNITA_EXE memoria=$UNITA_MEMORIA io=1|0|1|0|0|1|1" &
+memoria="$PWD/stubs/bin/memoria-test.bin"
+rm -f "$memoria"
+socat pty,raw,echo=0,link=/dev/ttyUSB5 EXEC:"mono $UNITA_EXE memoria=$memoria io=1|0|1|0|0|1|1" &
 pids+=($!); export UNITA_PID=$!
 socat pty,raw,echo=0,link=/dev/ttyUSB6 EXEC:"sleep 3600" &
 pids+=($!)

@@ -1,5 +1,5 @@
 #!/usr/bin/env bash
-# Builds the program, the unit's stand-in (stubs/UnitaSimulata) and the modem-line preload
+# Builds the unit's stand-in (stubs/UnitaSimulata) and the modem-line preload
 # (stubs/bin/modemlines.so). Sourced by start.sh and test.sh.
 set -e
 stubs="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)"
