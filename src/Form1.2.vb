@@ -554,7 +554,7 @@ Partial Public Class Form1
             Return vbNull
         Else
             Dim linecoord1 As New Point(CInt(x), CInt(y))
-            Dim linecoord2 As New Point(100, CInt(y))
+            Dim linecoord2 As New Point(CInt(x) + 100, CInt(y))
             Dim line1 As Point = linesList(index)._start
             Dim line2 As Point = linesList(index)._end
             ' A horizontal line through the cursor is intersected with the chosen ray, so the

@@ -80,20 +80,27 @@ Public Class CorsiaTests
                        ApriCorsia(f, 200, 100, 0)
                        f.CheckBoxEditRadar.Checked = True
                        f.RadioButtonEditRed.Checked = True
-                       Dim presa = PuntoSulRaggio(f, 6, 100)
-                       Dim rilascio As New Point(presa.X - 15, presa.Y - 30)
-                       Mouse(f.Panel, "OnMouseDown", presa)
-                       Mouse(f.Panel, "OnMouseMove", rilascio)
-                       Mouse(f.Panel, "OnMouseUp", rilascio)
+                       Rispondi()
+                       ' The handle lands where the ray crosses the pointer's height, whatever its x,
+                       ' column 100 of the panel included.
+                       Dim centro As New PointF(f.Panel.Width / 2, f.Panel.Height)
+                       Dim attesi As New List(Of Double)
+                       For Each raggio In {6, 7}
+                           Dim presa = PuntoSulRaggio(f, raggio, 100)
+                           Dim rilascio As New Point(If(raggio = 6, presa.X - 15, 100), presa.Y - 30)
+                           Mouse(f.Panel, "OnMouseDown", presa)
+                           Mouse(f.Panel, "OnMouseMove", rilascio)
+                           Mouse(f.Panel, "OnMouseUp", rilascio)
+                           Dim fineRaggio = PuntoSulRaggio(f, raggio, 255)
+                           Dim x As Double = CInt(centro.X) + (fineRaggio.X - CInt(centro.X)) * (centro.Y - rilascio.Y) / (centro.Y - fineRaggio.Y)
+                           attesi.Add(Math.Sqrt((CInt(x) - centro.X) ^ 2 + (centro.Y - rilascio.Y) ^ 2) + 6)
+                       Next
                        Assert.True(f.touched)
                        f.ButtonScriviCorsia.PerformClick()
-                       ' The handle lands where the ray crosses the pointer's height, whatever its x.
-                       Dim centro As New PointF(f.Panel.Width / 2, f.Panel.Height)
-                       Dim fineRaggio = PuntoSulRaggio(f, 6, 255)
-                       Dim x As Double = CInt(centro.X) + (fineRaggio.X - CInt(centro.X)) * (centro.Y - rilascio.Y) / (centro.Y - fineRaggio.Y)
-                       Dim atteso As Double = Math.Sqrt((CInt(x) - centro.X) ^ 2 + (centro.Y - rilascio.Y) ^ 2) + 6
-                       Assert.InRange(CInt(Unita("R07", Rossi + 5)), atteso - 1, atteso + 1)
+                       Assert.InRange(CInt(Unita("R07", Rossi + 5)), attesi(0) - 1, attesi(0) + 1)
+                       Assert.InRange(CInt(Unita("R07", Rossi + 6)), attesi(1) - 1, attesi(1) + 1)
                        Assert.Equal("100", Unita("R07", Rossi + 4))
+                       Assert.Empty(Messaggi)
                        f.CheckBoxEditRadar.Checked = False
                    End Sub)
     End Sub
