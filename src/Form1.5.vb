@@ -137,7 +137,7 @@ Partial Public Class Form1
                         Exit For
                     End If
                     If Chr(bytes(currentbyte)).ToString.Contains("B") And Chr(bytes(currentbyte + 1)).ToString.Contains("T") And Chr(bytes(currentbyte + 2)).ToString.Contains("M") And Chr(bytes(currentbyte + 3)).ToString.Contains("D") And Chr(bytes(currentbyte + 4)).ToString.Contains("C") And Chr(bytes(currentbyte + 5)).ToString.Contains("L") Then
-                        newname = Chr(bytes(currentbyte)) & Chr(bytes(currentbyte + 1)) & Chr(bytes(currentbyte + 2)) & Chr(bytes(currentbyte + 3)) & " " & Chr(bytes(currentbyte + 5)) & Chr(bytes(currentbyte + 7)) & Chr(bytes(currentbyte + 8))
+                        newname = Chr(bytes(currentbyte)) & Chr(bytes(currentbyte + 1)) & Chr(bytes(currentbyte + 2)) & Chr(bytes(currentbyte + 3)) & Chr(bytes(currentbyte + 4)) & Chr(bytes(currentbyte + 5)) & " " & Chr(bytes(currentbyte + 7)) & Chr(bytes(currentbyte + 9)) & Chr(bytes(currentbyte + 10))
                         Exit For
                     End If
                 Catch

@@ -63,7 +63,7 @@ Public Class FirmwareTests
     Sub FW_AnalyzerRiconosceIlModello()
         SuFinestra(Sub(f)
                        Dim casi = {("ETSA1|0100A", 1, "ETSA1 0100A"), ("ETSDN|0200", 2, "ETSDN 0200"), ("BTETSA1_0300", 3, "BTETSA1 0300"),
-                                   ("BTETSDN_0400", 4, "BTETSDN 0400"), ("ETSB1|0500B", 5, "ETSB1 0500B"), ("X19A1|0123A", -1, "X19A1 0123A"), ("", -1, "")}
+                                   ("BTETSDN_0400", 4, "BTETSDN 0400"), ("ETSB1|0500B", 5, "ETSB1 0500B"), ("X19A1|0123A", -1, "X19A1 0123A"), ("BTMDCL_1x23", -1, "BTMDCL 123"), ("", -1, "")}
                        For Each caso In casi
                            Dim nome As String = Nothing
                            Assert.Equal(caso.Item2, f.FW_Analyzer(Immagine(caso.Item1), nome))
