@@ -13,7 +13,7 @@ Partial Public Class Form1
     ''' offset, no two signatures can both match.
     ''' </summary>
     Public Function FW_Analyzer(filename As String, ByRef newname As String)
-        Dim filestreamer As New FileStream(filename, FileMode.Open)
+        Dim filestreamer As New FileStream(filename, FileMode.Open, FileAccess.Read)
         Dim binaryreader As New BinaryReader(filestreamer)
         Dim bytes() As Byte
         Dim index As Long = 0

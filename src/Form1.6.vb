@@ -25,16 +25,17 @@ Partial Public Class Form1
         Dim byteHex As String
         Dim riga, nRighe As Integer
         Try
-            fs = New FileStream(Filename, FileMode.Open)
+            fs = New FileStream(Filename, FileMode.Open, FileAccess.Read)
             reader = New BinaryReader(fs)
             somma = 0
             buffer = reader.ReadBytes(CInt(fs.Length))
             fs.Close()
-            ' Clears bytes 28 to 32 so the old checksum field does not count toward the new sum.
-            For i As Integer = 0 To 4
-                buffer(28 + i) = 0
-            Next
             If TypeFw = 3 Or TypeFw = 4 Or TypeFw = 6 Then
+                ' Clears bytes 28 to 31 so the old checksum field does not count toward the new
+                ' sum.
+                For i As Integer = 0 To 3
+                    buffer(28 + i) = 0
+                Next
                 ' Sums nine little-endian 32-bit words, bytes 0 to 35, with the checksum field
                 ' already cleared.
                 For j As Integer = 0 To 32 Step 4

@@ -29,7 +29,10 @@ Public Class FirmwareTests
                        f.TabControl2.SelectedTab = f.TabPage4
                        f.TextBoxNomeFW.Text = fw
                        Rispondi()
-                       f.ButtonCaricaFW.PerformClick()
+                       ' Another program holds the image open for reading only: the update only reads it.
+                       Using lettore As New FileStream(fw, FileMode.Open, FileAccess.Read, FileShare.Read)
+                           f.ButtonCaricaFW.PerformClick()
+                       End Using
                        Assert.Equal({"Avvio in boot mode...", "Caricamento firmware...", "Aggiornamento in corso", "Verifica in corso...", "Avvio in operating mode...", "Aggiornamento completato con successo", "Aggiornamento completato con successo"}, Messaggi)
                        For i = 0 To righe.Length - 1
                            Assert.Equal(righe(i), Unita("R97", i * 256, 256))
@@ -81,7 +84,9 @@ Public Class FirmwareTests
                        Dim righe() As String = f.Elab_Fw(fw, 1)
                        Assert.Equal({512, 512, 512}, righe.Select(Function(r) r.Length))
                        Assert.Equal(BitConverter.ToString(dati, 512, 88).Replace("-", "") & New String("0"c, 336), righe(2))
+                       Assert.Equal(BitConverter.ToString(dati, 0, 256).Replace("-", ""), righe(0))
                        Dim tipo3() As String = f.Elab_Fw(fw, 3)
+                       Assert.Equal(BitConverter.ToString(dati, 32, 224).Replace("-", ""), tipo3(0).Substring(64))
                        Dim riga0() As Byte = Enumerable.Range(0, 36).Select(Function(i) Convert.ToByte(tipo3(0).Substring(i * 2, 2), 16)).ToArray()
                        Dim somma As Long = Enumerable.Range(0, 9).Sum(Function(i) CLng(BitConverter.ToUInt32(riga0, i * 4)))
                        Assert.Equal(0L, somma Mod 4294967296L)
