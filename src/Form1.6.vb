@@ -75,6 +75,8 @@ Partial Public Class Form1
             End If
         Catch ex As Exception
             AggiornaLog(ex)
+            ' No rows, so the caller refuses the image.
+            ReDim righe(-1)
         End Try
         Return righe
     End Function

@@ -74,6 +74,9 @@ Module Finestra
             Dim risposta As String = If(risposte.Count > 0, risposte.Dequeue(), "OK")
             Dim bottoni = box.Controls.OfType(Of Button)()
             Dim bottone As Button = bottoni.FirstOrDefault(Function(b) b.Text = risposta)
+            ' A box with neither that button nor a text field gets its last button (Cancel, No), so
+            ' an unexpected box ends the job instead of stopping the run.
+            If bottone Is Nothing AndAlso Not box.Controls.OfType(Of TextBox)().Any() Then bottone = bottoni.Last()
             If bottone Is Nothing Then
                 box.Controls.OfType(Of TextBox)().First().Text = risposta
                 bottone = bottoni.First(Function(b) b.Text = "OK")

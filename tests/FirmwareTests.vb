@@ -4,14 +4,14 @@ Imports System.Text
 ''' <summary>The firmware update and the rules it rests on; the error log.</summary>
 Public Class FirmwareTests
 
-    ' A firmware image of lunghezza bytes with the signature at byte 40, saved as
+    ' A firmware image of lunghezza bytes with the signature at byte 40 (at its end when shorter), saved as
     ' "<nome>@<byte sum in 8 hex digits>.bin" unless somma is given.
     Private Function Immagine(ByVal firma As String, Optional ByVal lunghezza As Integer = 600, Optional ByVal somma As String = Nothing) As String
         Dim dati(lunghezza - 1) As Byte
         For i = 0 To dati.Length - 1
             dati(i) = CByte((i * 7 + 3) Mod 256)
         Next
-        Encoding.ASCII.GetBytes(firma).CopyTo(dati, 40)
+        Encoding.ASCII.GetBytes(firma).CopyTo(dati, Math.Min(40, lunghezza - firma.Length))
         If somma Is Nothing Then somma = dati.Sum(Function(b) CInt(b)).ToString("X8")
         Dim percorso As String = Path.Combine(Path.GetTempPath(), "fw" & Guid.NewGuid.ToString("N") & "@" & somma & ".bin")
         File.WriteAllBytes(percorso, dati)
@@ -46,17 +46,21 @@ Public Class FirmwareTests
     End Sub
 
     <Fact>
-    Sub UnFileConChecksumErratoVieneRifiutato()
+    Sub UnFileConChecksumErratoOTroncoVieneRifiutato()
         SuFinestra(Sub(f)
                        Connetti(f)
                        Dim primaRiga As String = Unita("R97", 0, 256)
                        f.TabControl2.SelectedTab = f.TabPage4
-                       f.TextBoxNomeFW.Text = Immagine("ETSA1|0100A", somma:="00000001")
-                       Rispondi("OK")
-                       f.ButtonCaricaFW.PerformClick()
-                       Assert.Equal({"Il file è corrotto, si consiglia di eliminarlo"}, Messaggi)
-                       Assert.Equal(primaRiga, Unita("R97", 0, 256))
-                       Assert.Equal("ETSA1 0100", Unita("R00", ""))
+                       ' A type 3 image too short for its checksum field gives no rows.
+                       For Each caso In {(Immagine("ETSA1|0100A", somma:="00000001"), "Il file è corrotto, si consiglia di eliminarlo"),
+                                         (Immagine("BTETSA1_0300", 20), "Errore! Il firmware selezionato non è valido" & vbLf & "BTETSA1 0300")}
+                           f.TextBoxNomeFW.Text = caso.Item1
+                           Rispondi("OK")
+                           f.ButtonCaricaFW.PerformClick()
+                           Assert.Equal({caso.Item2}, Messaggi)
+                           Assert.Equal(primaRiga, Unita("R97", 0, 256))
+                           Assert.Equal("ETSA1 0100", Unita("R00", ""))
+                       Next
                        Assert.True(f.PanelConf.Enabled AndAlso f.Panel2.Enabled)
                        f.TabControl2.SelectedIndex = 0
                    End Sub)
