@@ -5,22 +5,23 @@ Imports System.Reflection
 ''' <summary>The lane tab: the zone read, drawn, set up, dragged and written back.</summary>
 Public Class CorsiaTests
 
-    Const Gialli As Integer = 10 + &H908, Rossi As Integer = 21 + &H908
+    Const Gialli As Integer = &H908, Rossi As Integer = 11 + &H908
 
-    ' Radar A, on and with its lane switch on, gets these lengths and NC bits in the unit, then
-    ' "Configura Corsia" reads them.
-    Private Sub ApriCorsia(ByVal f As Form1, ByVal giallo As Integer, ByVal rosso As Integer, ByVal nc As Integer)
+    ' The radar (Radar A unless given, on and with its lane switch on) gets these lengths and NC
+    ' bits in the unit, then "Configura Corsia" reads them.
+    Private Sub ApriCorsia(ByVal f As Form1, ByVal giallo As Integer, ByVal rosso As Integer, ByVal nc As Integer, Optional ByVal radar As Integer = 0)
         Connetti(f)
         Rispondi("OK", "OK", "OK")
+        f.TabControl2.SelectedTab = f.TabPage10
         f.CheckBoxAvanzateRadar.Checked = False
         For i = 0 To 10
-            Unita("W07", Gialli + i, giallo)
-            Unita("W07", Rossi + i, rosso)
+            Unita("W07", Gialli + &H16 * radar + i, giallo)
+            Unita("W07", Rossi + &H16 * radar + i, rosso)
         Next
         Unita("W07", 1009, nc)
         Unita("W08", CStr(&H8BA), "1")
         Unita("W08", CStr(&H8E6), "1")
-        f.ComboBoxSelRadar.SelectedIndex = 0
+        f.ComboBoxSelRadar.SelectedIndex = radar
         f.ButtonReadRadar.PerformClick()
         f.Button3.PerformClick()
         Assert.Same(f.TabPage8, f.TabControl2.SelectedTab)
@@ -60,16 +61,21 @@ Public Class CorsiaTests
     <Fact>
     Sub ImpostazioneAutomaticaDaLarghezzaEDistanze()
         SuFinestra(Sub(f)
-                       ApriCorsia(f, 0, 0, 0)
-                       Rispondi("3", "4", "6")
-                       f.ButtonSetupCorsia.PerformClick()
-                       Assert.Equal(3, Messaggi.Count)
-                       f.ButtonScriviCorsia.PerformClick()
-                       For i = 0 To 10
-                           Dim bordo As Double = 1.5 / Math.Cos((46 + 8 * Math.Min(i, 10 - i)) * Math.PI / 180)
-                           Dim rosso As Integer = If(i = 5, 100, CInt(Math.Min(bordo, 4) * 25))
-                           Dim giallo As Integer = If(i = 5, 150, CInt(Math.Min(bordo, 6) * 25))
-                           Assert.Equal({giallo.ToString, rosso.ToString}, {Unita("R07", Gialli + i), Unita("R07", Rossi + i)})
+                       ' Radar D's block ends just before the tower node, which keeps its value.
+                       For Each radar In {0, 3}
+                           Unita("W07", &H960, 7)
+                           ApriCorsia(f, 0, 0, 0, radar)
+                           Rispondi("3", "4", "6")
+                           f.ButtonSetupCorsia.PerformClick()
+                           Assert.Equal(3, Messaggi.Count)
+                           f.ButtonScriviCorsia.PerformClick()
+                           For i = 0 To 10
+                               Dim bordo As Double = 1.5 / Math.Cos((46 + 8 * Math.Min(i, 10 - i)) * Math.PI / 180)
+                               Dim rosso As Integer = If(i = 5, 100, CInt(Math.Min(bordo, 4) * 25))
+                               Dim giallo As Integer = If(i = 5, 150, CInt(Math.Min(bordo, 6) * 25))
+                               Assert.Equal({giallo.ToString, rosso.ToString}, {Unita("R07", Gialli + &H16 * radar + i), Unita("R07", Rossi + &H16 * radar + i)})
+                           Next
+                           Assert.Equal("7", Unita("R07", &H960))
                        Next
                    End Sub)
     End Sub
