@@ -92,76 +92,80 @@ Partial Public Class Form1
 
         If CheckBoxAvanzateRadar.Checked = True Then
 
-            radarSetts.EtsLedTower = 0
-            ' Stored as 0 or 1 only.
-            If CheckBoxTorretta.Checked = True Then radarSetts.EtsLedTower = 1
+            Try
+                radarSetts.EtsLedTower = 0
+                ' Stored as 0 or 1 only.
+                If CheckBoxTorretta.Checked = True Then radarSetts.EtsLedTower = 1
 
-            'Tabella Avanzate                
+                'Tabella Avanzate                
 
-            'Attivazione
-            radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfAttivazione.optionOn = DataGridViewAvanzateAct.Rows(0).Cells(0).Value
-            radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfAttivazione.IP1 = DataGridViewAvanzateAct.Rows(0).Cells(1).Value
-            radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfAttivazione.IP2 = DataGridViewAvanzateAct.Rows(0).Cells(2).Value
-            radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfAttivazione.IN1 = DataGridViewAvanzateAct.Rows(0).Cells(3).Value
-            radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfAttivazione.IN2 = DataGridViewAvanzateAct.Rows(0).Cells(4).Value
-            'Switch
-            radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfSwitch.optionOn = DataGridViewAvanzateSwitch.Rows(0).Cells(0).Value
-            radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfSwitch.IP1 = DataGridViewAvanzateSwitch.Rows(0).Cells(1).Value
-            radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfSwitch.IP2 = DataGridViewAvanzateSwitch.Rows(0).Cells(2).Value
-            radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfSwitch.IN1 = DataGridViewAvanzateSwitch.Rows(0).Cells(3).Value
-            radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfSwitch.IN2 = DataGridViewAvanzateSwitch.Rows(0).Cells(4).Value
+                'Attivazione
+                radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfAttivazione.optionOn = DataGridViewAvanzateAct.Rows(0).Cells(0).Value
+                radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfAttivazione.IP1 = DataGridViewAvanzateAct.Rows(0).Cells(1).Value
+                radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfAttivazione.IP2 = DataGridViewAvanzateAct.Rows(0).Cells(2).Value
+                radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfAttivazione.IN1 = DataGridViewAvanzateAct.Rows(0).Cells(3).Value
+                radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfAttivazione.IN2 = DataGridViewAvanzateAct.Rows(0).Cells(4).Value
+                'Switch
+                radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfSwitch.optionOn = DataGridViewAvanzateSwitch.Rows(0).Cells(0).Value
+                radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfSwitch.IP1 = DataGridViewAvanzateSwitch.Rows(0).Cells(1).Value
+                radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfSwitch.IP2 = DataGridViewAvanzateSwitch.Rows(0).Cells(2).Value
+                radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfSwitch.IN1 = DataGridViewAvanzateSwitch.Rows(0).Cells(3).Value
+                radarOfficialContainerSetts.radars(ComboBoxSelRadar.SelectedIndex).byteConfSwitch.IN2 = DataGridViewAvanzateSwitch.Rows(0).Cells(4).Value
 
-            Dim byteHelper As Byte = 0
-            ' Math.Abs turns a checked box (True, -1 in VB) into 1. Bit 0 is R, bit 1 RT, bit 2 Y,
-            ' bit 3 YT, so R and Y checked give 1 Or 4 = 5. The result is at most 15 and fits the
-            ' Byte.
-            byteHelper = Math.Abs(CInt(RadarRL1R.Checked)) Or Math.Abs(CInt(RadarRL1RT.Checked)) << 1 Or Math.Abs(CInt(RadarRL1Y.Checked)) << 2 Or Math.Abs(CInt(RadarRL1YT.Checked)) << 3
-            radarSetts.Rele1RadarByteConf = byteHelper
+                Dim byteHelper As Byte = 0
+                ' Math.Abs turns a checked box (True, -1 in VB) into 1. Bit 0 is R, bit 1 RT, bit 2 Y,
+                ' bit 3 YT, so R and Y checked give 1 Or 4 = 5. The result is at most 15 and fits the
+                ' Byte.
+                byteHelper = Math.Abs(CInt(RadarRL1R.Checked)) Or Math.Abs(CInt(RadarRL1RT.Checked)) << 1 Or Math.Abs(CInt(RadarRL1Y.Checked)) << 2 Or Math.Abs(CInt(RadarRL1YT.Checked)) << 3
+                radarSetts.Rele1RadarByteConf = byteHelper
 
-            byteHelper = 0
-            byteHelper = Math.Abs(CInt(RadarRL2R.Checked)) Or Math.Abs(CInt(RadarRL2RT.Checked)) << 1 Or Math.Abs(CInt(RadarRL2Y.Checked)) << 2 Or Math.Abs(CInt(RadarRL2YT.Checked)) << 3
-            radarSetts.Rele2RadarByteConf = byteHelper
+                byteHelper = 0
+                byteHelper = Math.Abs(CInt(RadarRL2R.Checked)) Or Math.Abs(CInt(RadarRL2RT.Checked)) << 1 Or Math.Abs(CInt(RadarRL2Y.Checked)) << 2 Or Math.Abs(CInt(RadarRL2YT.Checked)) << 3
+                radarSetts.Rele2RadarByteConf = byteHelper
 
-            byteHelper = 0
-            byteHelper = Math.Abs(CInt(RadarRL3R.Checked)) Or Math.Abs(CInt(RadarRL3RT.Checked)) << 1 Or Math.Abs(CInt(RadarRL3Y.Checked)) << 2 Or Math.Abs(CInt(RadarRL3YT.Checked)) << 3
-            radarSetts.Rele3RadarByteConf = byteHelper
+                byteHelper = 0
+                byteHelper = Math.Abs(CInt(RadarRL3R.Checked)) Or Math.Abs(CInt(RadarRL3RT.Checked)) << 1 Or Math.Abs(CInt(RadarRL3Y.Checked)) << 2 Or Math.Abs(CInt(RadarRL3YT.Checked)) << 3
+                radarSetts.Rele3RadarByteConf = byteHelper
 
-            byteHelper = 0
-            byteHelper = Math.Abs(CInt(RadarBuzR.Checked)) Or Math.Abs(CInt(RadarBuzRT.Checked)) << 1 Or Math.Abs(CInt(RadarBuzY.Checked)) << 2 Or Math.Abs(CInt(RadarBuzYT.Checked)) << 3
-            radarSetts.EtsBuzRadarByteConf = byteHelper
+                byteHelper = 0
+                byteHelper = Math.Abs(CInt(RadarBuzR.Checked)) Or Math.Abs(CInt(RadarBuzRT.Checked)) << 1 Or Math.Abs(CInt(RadarBuzY.Checked)) << 2 Or Math.Abs(CInt(RadarBuzYT.Checked)) << 3
+                radarSetts.EtsBuzRadarByteConf = byteHelper
 
-            byteHelper = 0
-            byteHelper = Math.Abs(CInt(RadarRedR.Checked)) Or Math.Abs(CInt(RadarRedRT.Checked)) << 1 Or Math.Abs(CInt(RadarRedY.Checked)) << 2 Or Math.Abs(CInt(RadarRedYT.Checked)) << 3
-            radarSetts.EtsRedLightRadarByteConf = byteHelper
+                byteHelper = 0
+                byteHelper = Math.Abs(CInt(RadarRedR.Checked)) Or Math.Abs(CInt(RadarRedRT.Checked)) << 1 Or Math.Abs(CInt(RadarRedY.Checked)) << 2 Or Math.Abs(CInt(RadarRedYT.Checked)) << 3
+                radarSetts.EtsRedLightRadarByteConf = byteHelper
 
-            byteHelper = 0
-            byteHelper = Math.Abs(CInt(RadarYellowR.Checked)) Or Math.Abs(CInt(RadarYellowRT.Checked)) << 1 Or Math.Abs(CInt(RadarYellowY.Checked)) << 2 Or Math.Abs(CInt(RadarYellowYT.Checked)) << 3
-            radarSetts.EtsYellowLightRadarByteConf = byteHelper
+                byteHelper = 0
+                byteHelper = Math.Abs(CInt(RadarYellowR.Checked)) Or Math.Abs(CInt(RadarYellowRT.Checked)) << 1 Or Math.Abs(CInt(RadarYellowY.Checked)) << 2 Or Math.Abs(CInt(RadarYellowYT.Checked)) << 3
+                radarSetts.EtsYellowLightRadarByteConf = byteHelper
 
-            byteHelper = 0
-            byteHelper = Math.Abs(CInt(RadarGreenR.Checked)) Or Math.Abs(CInt(RadarGreenRT.Checked)) << 1 Or Math.Abs(CInt(RadarGreenY.Checked)) << 2 Or Math.Abs(CInt(RadarGreenYT.Checked)) << 3
-            radarSetts.EtsGreenLightRadarByteConf = byteHelper
-
-
-            ' Positions are stored as combo indexes, so the item order in each combo is what gets
-            ' written.
-            radarSetts.RadarBackInverse = ComboBoxPosRadarBack.SelectedIndex
-            radarSetts.RadarFrontInverse = ComboBoxPosRadarFront.SelectedIndex
-            radarSetts.Radar3Inverse = ComboBoxPosRadar3.SelectedIndex
-            radarSetts.Radar4Inverse = ComboBoxPosRadar4.SelectedIndex
-
-            ' Each step counts 25 and the result is capped at 200. A value of 5 gives 125, and 9
-            ' gives 225, which becomes 200.
-            radarBasicSetts.NormalModeFrontRed = IIf(NumericUpDownRedFront.Value * 25 < 200, NumericUpDownRedFront.Value * 25, 200)
-            radarBasicSetts.NormalModeFrontYel = IIf(NumericUpDownYelFront.Value * 25 < 200, NumericUpDownYelFront.Value * 25, 200)
-
-            radarBasicSetts.NormalModeRearRed = IIf(NumericUpDownRedRear.Value * 25 < 200, NumericUpDownRedRear.Value * 25, 200)
-            radarBasicSetts.NormalModeRearYel = IIf(NumericUpDownYelRear.Value * 25 < 200, NumericUpDownYelRear.Value * 25, 200)
+                byteHelper = 0
+                byteHelper = Math.Abs(CInt(RadarGreenR.Checked)) Or Math.Abs(CInt(RadarGreenRT.Checked)) << 1 Or Math.Abs(CInt(RadarGreenY.Checked)) << 2 Or Math.Abs(CInt(RadarGreenYT.Checked)) << 3
+                radarSetts.EtsGreenLightRadarByteConf = byteHelper
 
 
-            radarBasicSetts.saveNormalModeParametri()
-            radarOfficialContainerSetts.saveRadars()
-            radarSetts.saveParametri()
+                ' Positions are stored as combo indexes, so the item order in each combo is what gets
+                ' written.
+                radarSetts.RadarBackInverse = ComboBoxPosRadarBack.SelectedIndex
+                radarSetts.RadarFrontInverse = ComboBoxPosRadarFront.SelectedIndex
+                radarSetts.Radar3Inverse = ComboBoxPosRadar3.SelectedIndex
+                radarSetts.Radar4Inverse = ComboBoxPosRadar4.SelectedIndex
+
+                ' Each step counts 25 and the result is capped at 200. A value of 5 gives 125, and 9
+                ' gives 225, which becomes 200.
+                radarBasicSetts.NormalModeFrontRed = IIf(NumericUpDownRedFront.Value * 25 < 200, NumericUpDownRedFront.Value * 25, 200)
+                radarBasicSetts.NormalModeFrontYel = IIf(NumericUpDownYelFront.Value * 25 < 200, NumericUpDownYelFront.Value * 25, 200)
+
+                radarBasicSetts.NormalModeRearRed = IIf(NumericUpDownRedRear.Value * 25 < 200, NumericUpDownRedRear.Value * 25, 200)
+                radarBasicSetts.NormalModeRearYel = IIf(NumericUpDownYelRear.Value * 25 < 200, NumericUpDownYelRear.Value * 25, 200)
+
+
+                radarBasicSetts.saveNormalModeParametri()
+                radarOfficialContainerSetts.saveRadars()
+                radarSetts.saveParametri()
+            Catch ex As Exception
+                AggiornaLog(ex)
+            End Try
         Else
 
             Try

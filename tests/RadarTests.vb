@@ -115,6 +115,16 @@ Public Class RadarTests
                        Assert.Equal({1, 0, 1, 1}, {f.ComboBoxPosRadarBack.SelectedIndex, f.ComboBoxPosRadarFront.SelectedIndex, f.ComboBoxPosRadar3.SelectedIndex, f.ComboBoxPosRadar4.SelectedIndex})
                        Assert.Equal({3D, 5D, 2D, 7D}, {f.NumericUpDownRedFront.Value, f.NumericUpDownYelFront.Value, f.NumericUpDownRedRear.Value, f.NumericUpDownYelRear.Value})
                        Assert.False(f.CheckBoxTorretta.Checked)
+                       ' A stored position the box can't show (255, as in an erased unit) leaves it
+                       ' empty, as in a window just started; the write fails, and the window still
+                       ' comes back from "Writing...".
+                       Unita("W07", &H8B6, 255)
+                       f.ComboBoxPosRadarBack.SelectedIndex = -1
+                       f.ButtonReadRadar.PerformClick()
+                       f.ButtonWriteRadar.PerformClick()
+                       Assert.True(f.Enabled)
+                       Assert.Equal("Connected", f.LabelConnected.Text)
+                       Unita("W07", &H8B6, 0)
                        f.CheckBoxAvanzateRadar.Checked = False
                    End Sub)
     End Sub
