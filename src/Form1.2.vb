@@ -544,6 +544,7 @@ Partial Public Class Form1
                 e.Graphics.FillEllipse(dataBrushRosso, ellipseBound)
             Next
         End If
+        brushGialla.Dispose() : Brush.Dispose() : dataBrushRosso.Dispose() : dataBrushGiallo.Dispose()
 
     End Sub
 

@@ -16,6 +16,7 @@ Partial Public Class Form1
         showWaitMsg("Reading...")
         If (ComboBoxSelRadar.SelectedIndex = -1) Then
             MsgBox("Errore, selezionare un radar")
+            showWaitMsg(Nothing)
         Else
             resetRadarView()
             If CheckBoxAvanzateRadar.Checked = True Then
@@ -373,7 +374,8 @@ Partial Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If showChangeUnsavedAlert() = MsgBoxResult.Ok Then
-            ' This read clears touched, so the lane read at the end does not prompt again.
+            ' The user has agreed to lose the edits, so neither read below prompts again.
+            touched = False
             ButtonReadRadar_Click(Nothing, Nothing)
             TabControl2.TabPages.Add(TabPage8)
             TabControl2.SelectedTab = TabPage8

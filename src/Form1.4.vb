@@ -15,7 +15,7 @@ Partial Public Class Form1
         Try
             ' Each vertex length is capped at 255 so it fits one byte: 120 stays 120 and 300
             ' becomes 255. The arrays must hold at least 11 entries. A shorter one throws here,
-            ' the Catch logs it, and nothing is saved.
+            ' the Catch logs it, nothing is saved and the edits stay marked unsaved.
             radarBasicSetts.Red1 = IIf(redVerticesLength(0) < 255, redVerticesLength(0), 255)
             radarBasicSetts.Red2 = IIf(redVerticesLength(1) < 255, redVerticesLength(1), 255)
             radarBasicSetts.Red3 = IIf(redVerticesLength(2) < 255, redVerticesLength(2), 255)
@@ -54,10 +54,10 @@ Partial Public Class Form1
             rileggi = True
 
             Panel.Invalidate()
+            touched = False
         Catch ex As Exception
             AggiornaLog(ex)
         End Try
-        touched = False
     End Sub
 
     Public Sub writeRLInvert()

@@ -167,8 +167,8 @@ Partial Public Class Form1
             MsgBox("Aggiornamento in corso", , fwlength + 1)
 
             ' Rows are written from 1 upward; row 0 comes last through the wrap at the end of the
-            ' loop.
-            For i = 1 To fwlength - 1
+            ' loop. A single-row image starts at row 0.
+            For i = Math.Min(1, fwlength - 1) To fwlength - 1
                 If i > 0 Then LabelConnStatus.Text = i & " " & fwlength + 1
                 Dim stringaok As String = ""
                 If typeagg = 0 Then stringaok = AT.RDW_Command(nodestring & "F91", firmware(i), i, True)
