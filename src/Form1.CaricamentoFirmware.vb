@@ -7,11 +7,6 @@ Imports Microsoft.Win32
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    '-----------------------------------------------
-    ' VARIABILI PUBBLICHE
-
-    'Required by the Windows Form Designer
-
     ''' <summary>
     ''' Turns the image into rows of 512 hex characters, one per 256-byte device row, after
     ''' rewriting the checksum field for types 3, 4 and 6.

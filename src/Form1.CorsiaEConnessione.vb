@@ -610,8 +610,6 @@ Partial Public Class Form1
             bConnected = True
             LabelConnected.ForeColor = Color.FromName("DarkGreen")
             LabelConnected.Text = "Connected"
-            If TypeOf sender Is ComboBox Then
-            End If
         End If
         PanelConf.Enabled = bConnected
         If bConnected Then
@@ -651,8 +649,6 @@ Partial Public Class Form1
         LabelConnected.ForeColor = Color.FromName("DarkRed")
         LabelConnected.Text = "Disconnected"
         bConnected = False
-        If TypeOf sender Is ComboBox Then
-        End If
 
         Timer1.Enabled = bConnected
         PanelConf.Enabled = bConnected
@@ -696,7 +692,4 @@ Partial Public Class Form1
         Timer1.Start()
     End Sub
 
-
-#Region "Designer variables"
-#End Region
 End Class

@@ -160,13 +160,6 @@ End Class
 
 Partial Public Class Form1
 
-    Inherits System.Windows.Forms.Form
-
-End Class
-
-
-Partial Public Class Form1
-
     Partial Public Class RadarSettings
 
 

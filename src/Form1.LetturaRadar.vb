@@ -1,6 +1,3 @@
-Imports PCOMM.AutECLConn
-Imports PCOMM.AutECLOIA
-Imports PCOMM.AutECLPS
 Imports System.Windows.Forms.DataVisualization.Charting
 Imports System.Math
 Imports System.Windows.Forms

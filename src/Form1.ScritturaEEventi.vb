@@ -1,15 +1,8 @@
-Imports Anticollisione_Client.Utility.RuntimeParams
 Imports System.IO.Ports
 Imports System.Threading.Thread
-Imports Anticollisione_Client.AntiColl
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
-
-#Region "Flags"
-
-#End Region
-
 
     Private Sub ButtonScriviCorsia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonScriviCorsia.Click
         Try
@@ -379,10 +372,6 @@ Partial Public Class Form1
         modifiche = True
         Panel.Invalidate()
     End Sub
-
-#End Region
-
-#Region "RADAR ESTERNO : Lettura nome radar RS485"
 
 #End Region
 
