@@ -14,21 +14,21 @@ Partial Public Class Form1
                 ' Each result is stored in a Byte field. The reads run one at a time, and if any
                 ' call throws, the remaining reads are skipped. Those fields keep their previous
                 ' values, so the object can hold a mix of fresh and old bytes.
-                _rele1RadarByteConf = AT.RDW_Command("R07", 0 + (&H0 + &H900), "", False, False, "", 3000, -1)
-                _rele2RadarByteConf = AT.RDW_Command("R07", 1 + (&H0 + &H900), "", False, False, "", 3000, -1)
-                _rele3RadarByteConf = AT.RDW_Command("R07", 2 + (&H0 + &H900), "", False, False, "", 3000, -1)
-                _etsBuzRadarByteConf = AT.RDW_Command("R07", 3 + (&H0 + &H900), "", False, False, "", 3000, -1)
-                _etsRedLightRadarByteConf = AT.RDW_Command("R07", 4 + (&H0 + &H900), "", False, False, "", 3000, -1)
-                _etsYellowLightRadarByteConf = AT.RDW_Command("R07", 5 + (&H0 + &H900), "", False, False, "", 3000, -1)
-                _etsGreenLightRadarByteConf = AT.RDW_Command("R07", 6 + (&H0 + &H900), "", False, False, "", 3000, -1)
+                _rele1RadarByteConf = AT.RDW_Command("R07", 0 + &H900, "", False, False, "", 3000, -1)
+                _rele2RadarByteConf = AT.RDW_Command("R07", 1 + &H900, "", False, False, "", 3000, -1)
+                _rele3RadarByteConf = AT.RDW_Command("R07", 2 + &H900, "", False, False, "", 3000, -1)
+                _etsBuzRadarByteConf = AT.RDW_Command("R07", 3 + &H900, "", False, False, "", 3000, -1)
+                _etsRedLightRadarByteConf = AT.RDW_Command("R07", 4 + &H900, "", False, False, "", 3000, -1)
+                _etsYellowLightRadarByteConf = AT.RDW_Command("R07", 5 + &H900, "", False, False, "", 3000, -1)
+                _etsGreenLightRadarByteConf = AT.RDW_Command("R07", 6 + &H900, "", False, False, "", 3000, -1)
                 ' Front is at offset 7 and back at offset 6, which is not field order. Radars 3
                 ' and 4 follow at 8 and 9, giving &H8B7, &H8B6, &H8B8 and &H8B9. saveParametri
                 ' must keep exactly this mapping.
-                _radarFrontInverse = AT.RDW_Command("R07", 7 + (&H0 + &H8B0), "", False, False, "", 3000, -1)
-                _radarBackInverse = AT.RDW_Command("R07", 6 + (&H0 + &H8B0), "", False, False, "", 3000, -1)
-                _radar3Inverse = AT.RDW_Command("R07", 8 + (&H0 + &H8B0), "", False, False, "", 3000, -1)
-                _radar4Inverse = AT.RDW_Command("R07", 9 + (&H0 + &H8B0), "", False, False, "", 3000, -1)
-                _etsLedTower = AT.RDW_Command("R07", &H0 + &H89F, "", False, False, "", 3000, -1)
+                _radarFrontInverse = AT.RDW_Command("R07", 7 + &H8B0, "", False, False, "", 3000, -1)
+                _radarBackInverse = AT.RDW_Command("R07", 6 + &H8B0, "", False, False, "", 3000, -1)
+                _radar3Inverse = AT.RDW_Command("R07", 8 + &H8B0, "", False, False, "", 3000, -1)
+                _radar4Inverse = AT.RDW_Command("R07", 9 + &H8B0, "", False, False, "", 3000, -1)
+                _etsLedTower = AT.RDW_Command("R07", &H89F, "", False, False, "", 3000, -1)
             Catch ex As Exception
                 FunzioniVarie.AggiornaLog(ex)
             End Try
@@ -37,18 +37,18 @@ Partial Public Class Form1
             Try
                 ' The writes use the same addresses as loadParametri. The field value goes in the
                 ' third argument, where the reads pass an empty string.
-                AT.RDW_Command("W07", 0 + (&H0 + &H900), _rele1RadarByteConf, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 1 + (&H0 + &H900), _rele2RadarByteConf, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 2 + (&H0 + &H900), _rele3RadarByteConf, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 3 + (&H0 + &H900), _etsBuzRadarByteConf, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 4 + (&H0 + &H900), _etsRedLightRadarByteConf, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 5 + (&H0 + &H900), _etsYellowLightRadarByteConf, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 6 + (&H0 + &H900), _etsGreenLightRadarByteConf, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 7 + (&H0 + &H8B0), _radarFrontInverse, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 6 + (&H0 + &H8B0), _radarBackInverse, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 8 + (&H0 + &H8B0), _radar3Inverse, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 9 + (&H0 + &H8B0), _radar4Inverse, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", &H0 + &H89F, _etsLedTower, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 0 + &H900, _rele1RadarByteConf, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 1 + &H900, _rele2RadarByteConf, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 2 + &H900, _rele3RadarByteConf, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 3 + &H900, _etsBuzRadarByteConf, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 4 + &H900, _etsRedLightRadarByteConf, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 5 + &H900, _etsYellowLightRadarByteConf, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 6 + &H900, _etsGreenLightRadarByteConf, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 7 + &H8B0, _radarFrontInverse, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 6 + &H8B0, _radarBackInverse, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 8 + &H8B0, _radar3Inverse, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 9 + &H8B0, _radar4Inverse, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", &H89F, _etsLedTower, False, False, "", 3000, -1)
                 ' This is sent only after every W07 above has returned without an exception. A
                 ' failing write jumps to the Catch, and L02 is not sent.
                 AT.RDW_Command("L02", "", "", False, False, "", 3000, -1)
@@ -437,10 +437,10 @@ Partial Public Class Form1
             Try
                 ' The four normal-mode bytes sit at &H8CA to &H8CD, in the order rear yellow, rear
                 ' red, front yellow, front red. They do not depend on the combo box selection.
-                _normalModeRearRed = AT.RDW_Command("R07", 0 + (&H0 + &H8CB), "", False, False, "", 3000, -1)
-                _normalModeRearYel = AT.RDW_Command("R07", 0 + (&H0 + &H8CA), "", False, False, "", 3000, -1)
-                _normalModeFrontRed = AT.RDW_Command("R07", 0 + (&H0 + &H8CD), "", False, False, "", 3000, -1)
-                _normalModeFrontYel = AT.RDW_Command("R07", 0 + (&H0 + &H8CC), "", False, False, "", 3000, -1)
+                _normalModeRearRed = AT.RDW_Command("R07", 0 + &H8CB, "", False, False, "", 3000, -1)
+                _normalModeRearYel = AT.RDW_Command("R07", 0 + &H8CA, "", False, False, "", 3000, -1)
+                _normalModeFrontRed = AT.RDW_Command("R07", 0 + &H8CD, "", False, False, "", 3000, -1)
+                _normalModeFrontYel = AT.RDW_Command("R07", 0 + &H8CC, "", False, False, "", 3000, -1)
             Catch ex As Exception
                 FunzioniVarie.AggiornaLog(ex)
             End Try
@@ -448,10 +448,10 @@ Partial Public Class Form1
 
         Public Sub saveNormalModeParametri()
             Try
-                AT.RDW_Command("W07", 0 + (&H0 + &H8CB), _normalModeRearRed, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 0 + (&H0 + &H8CA), _normalModeRearYel, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 0 + (&H0 + &H8CD), _normalModeFrontRed, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 0 + (&H0 + &H8CC), _normalModeFrontYel, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 0 + &H8CB, _normalModeRearRed, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 0 + &H8CA, _normalModeRearYel, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 0 + &H8CD, _normalModeFrontRed, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 0 + &H8CC, _normalModeFrontYel, False, False, "", 3000, -1)
                 ' As in RadarSettings, L02 follows the four writes and is skipped if any of them
                 ' throws.
                 AT.RDW_Command("L02", "", "", False, False, "", 3000, -1)
@@ -474,36 +474,36 @@ Partial Public Class Form1
 
                 ' The node numbers are at &H8FC (back), &H8FD (front) and &H960 (tower). These
                 ' addresses do not depend on the selected radar.
-                _nodoBack = AT.RDW_Command("R07", 0 + (&H0 + &H8FC), "", False, False, "", 3000, -1)
-                _nodoFront = AT.RDW_Command("R07", 1 + (&H0 + &H8FC), "", False, False, "", 3000, -1)
-                _nodoTorretta = AT.RDW_Command("R07", 0 + (&H0 + &H960), "", False, False, "", 3000, -1)
+                _nodoBack = AT.RDW_Command("R07", 0 + &H8FC, "", False, False, "", 3000, -1)
+                _nodoFront = AT.RDW_Command("R07", 1 + &H8FC, "", False, False, "", 3000, -1)
+                _nodoTorretta = AT.RDW_Command("R07", 0 + &H960, "", False, False, "", 3000, -1)
 
                 ' Each radar owns a block of &H16 (22) bytes at &H908 + &H16 * radar. Offsets 0
                 ' to 21 fill that block exactly: yellow is at 0 to 10 and red at 11 to 21.
                 ' Example: for radar 1, Red1 is at 11 + &H908 + 22 = &H929. The four blocks end
                 ' just before the tower node at &H960.
-                _yellow1 = AT.RDW_Command("R07", 0 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _yellow2 = AT.RDW_Command("R07", 1 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _yellow3 = AT.RDW_Command("R07", 2 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _yellow4 = AT.RDW_Command("R07", 3 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _yellow5 = AT.RDW_Command("R07", 4 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _yellow6 = AT.RDW_Command("R07", 5 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _yellow7 = AT.RDW_Command("R07", 6 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _yellow8 = AT.RDW_Command("R07", 7 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _yellow9 = AT.RDW_Command("R07", 8 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _yellow10 = AT.RDW_Command("R07", 9 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _yellow11 = AT.RDW_Command("R07", 10 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _red1 = AT.RDW_Command("R07", 11 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _red2 = AT.RDW_Command("R07", 12 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _red3 = AT.RDW_Command("R07", 13 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _red4 = AT.RDW_Command("R07", 14 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _red5 = AT.RDW_Command("R07", 15 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _red6 = AT.RDW_Command("R07", 16 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _red7 = AT.RDW_Command("R07", 17 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _red8 = AT.RDW_Command("R07", 18 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _red9 = AT.RDW_Command("R07", 19 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _red10 = AT.RDW_Command("R07", 20 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
-                _red11 = AT.RDW_Command("R07", 21 + (&H0 + &H908) + (&H16 * radar), "", False, False, "", 3000, -1)
+                _yellow1 = AT.RDW_Command("R07", 0 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _yellow2 = AT.RDW_Command("R07", 1 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _yellow3 = AT.RDW_Command("R07", 2 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _yellow4 = AT.RDW_Command("R07", 3 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _yellow5 = AT.RDW_Command("R07", 4 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _yellow6 = AT.RDW_Command("R07", 5 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _yellow7 = AT.RDW_Command("R07", 6 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _yellow8 = AT.RDW_Command("R07", 7 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _yellow9 = AT.RDW_Command("R07", 8 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _yellow10 = AT.RDW_Command("R07", 9 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _yellow11 = AT.RDW_Command("R07", 10 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _red1 = AT.RDW_Command("R07", 11 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _red2 = AT.RDW_Command("R07", 12 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _red3 = AT.RDW_Command("R07", 13 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _red4 = AT.RDW_Command("R07", 14 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _red5 = AT.RDW_Command("R07", 15 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _red6 = AT.RDW_Command("R07", 16 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _red7 = AT.RDW_Command("R07", 17 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _red8 = AT.RDW_Command("R07", 18 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _red9 = AT.RDW_Command("R07", 19 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _red10 = AT.RDW_Command("R07", 20 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
+                _red11 = AT.RDW_Command("R07", 21 + &H908 + (&H16 * radar), "", False, False, "", 3000, -1)
             Catch ex As Exception
                 FunzioniVarie.AggiornaLog(ex)
             End Try
@@ -520,37 +520,37 @@ Partial Public Class Form1
                 Dim radar As Integer = My.Forms.Form1.ComboBoxSelRadar.SelectedIndex
 
                 'a seconda del radar chiamo i parametri salvati
-                AT.RDW_Command("W07", 0 + (&H0 + &H8FC), _nodoBack, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 0 + &H8FC, _nodoBack, False, False, "", 3000, -1)
                 ' The node numbers are written on every save, whatever radar is selected. Saving
                 ' one radar's distances therefore also rewrites these bytes.
-                AT.RDW_Command("W07", 1 + (&H0 + &H8FC), _nodoFront, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 0 + (&H0 + &H960), _nodoTorretta, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 1 + &H8FC, _nodoFront, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 0 + &H960, _nodoTorretta, False, False, "", 3000, -1)
 
                 ' These offsets must match loadParametri one for one. The radar index is read from
                 ' the combo box again here. If the selection changed after loading, the stored
                 ' distances are written into the newly selected radar's block.
-                AT.RDW_Command("W07", 0 + (&H0 + &H908) + (&H16 * radar), _yellow1, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 1 + (&H0 + &H908) + (&H16 * radar), _yellow2, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 2 + (&H0 + &H908) + (&H16 * radar), _yellow3, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 3 + (&H0 + &H908) + (&H16 * radar), _yellow4, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 4 + (&H0 + &H908) + (&H16 * radar), _yellow5, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 5 + (&H0 + &H908) + (&H16 * radar), _yellow6, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 6 + (&H0 + &H908) + (&H16 * radar), _yellow7, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 7 + (&H0 + &H908) + (&H16 * radar), _yellow8, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 8 + (&H0 + &H908) + (&H16 * radar), _yellow9, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 9 + (&H0 + &H908) + (&H16 * radar), _yellow10, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 10 + (&H0 + &H908) + (&H16 * radar), _yellow11, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 11 + (&H0 + &H908) + (&H16 * radar), _red1, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 12 + (&H0 + &H908) + (&H16 * radar), _red2, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 13 + (&H0 + &H908) + (&H16 * radar), _red3, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 14 + (&H0 + &H908) + (&H16 * radar), _red4, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 15 + (&H0 + &H908) + (&H16 * radar), _red5, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 16 + (&H0 + &H908) + (&H16 * radar), _red6, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 17 + (&H0 + &H908) + (&H16 * radar), _red7, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 18 + (&H0 + &H908) + (&H16 * radar), _red8, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 19 + (&H0 + &H908) + (&H16 * radar), _red9, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 20 + (&H0 + &H908) + (&H16 * radar), _red10, False, False, "", 3000, -1)
-                AT.RDW_Command("W07", 21 + (&H0 + &H908) + (&H16 * radar), _red11, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 0 + &H908 + (&H16 * radar), _yellow1, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 1 + &H908 + (&H16 * radar), _yellow2, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 2 + &H908 + (&H16 * radar), _yellow3, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 3 + &H908 + (&H16 * radar), _yellow4, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 4 + &H908 + (&H16 * radar), _yellow5, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 5 + &H908 + (&H16 * radar), _yellow6, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 6 + &H908 + (&H16 * radar), _yellow7, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 7 + &H908 + (&H16 * radar), _yellow8, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 8 + &H908 + (&H16 * radar), _yellow9, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 9 + &H908 + (&H16 * radar), _yellow10, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 10 + &H908 + (&H16 * radar), _yellow11, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 11 + &H908 + (&H16 * radar), _red1, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 12 + &H908 + (&H16 * radar), _red2, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 13 + &H908 + (&H16 * radar), _red3, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 14 + &H908 + (&H16 * radar), _red4, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 15 + &H908 + (&H16 * radar), _red5, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 16 + &H908 + (&H16 * radar), _red6, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 17 + &H908 + (&H16 * radar), _red7, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 18 + &H908 + (&H16 * radar), _red8, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 19 + &H908 + (&H16 * radar), _red9, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 20 + &H908 + (&H16 * radar), _red10, False, False, "", 3000, -1)
+                AT.RDW_Command("W07", 21 + &H908 + (&H16 * radar), _red11, False, False, "", 3000, -1)
                 ' This is skipped if any write above throws, so L02 only ever follows a complete
                 ' set of node and distance writes.
                 AT.RDW_Command("L02", "", "", False, False, "", 3000, -1)
