@@ -156,7 +156,7 @@ Partial Public Class Form1
         Try
             Dim firmware() As String = Fw
             Dim fwlength As Integer = firmware.Count
-            Dim resp As String = AT.RDW_Command(nodestring & "R98", "", "")
+            AT.RDW_Command(nodestring & "R98", "", "")
             Dim savefail As Integer
 
             MsgBox("Aggiornamento in corso", , fwlength + 1)

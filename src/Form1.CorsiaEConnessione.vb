@@ -292,26 +292,19 @@ Partial Public Class Form1
             Dim larghezzaCorsia As Double = Double.Parse(larghezzaCorsiaStr)
             Dim medialarghezza = larghezzaCorsia / 2
 
-            Dim angeloverticale As Integer = 0
             Dim angolodeviazione As Double = 8
-            Dim verticeX As Double = 8
-            Dim verticeY As Double = 8
 
             Dim asseYPos As Double = 46
-            Dim deviazionediAPPOGGIO As Double = 8
             Dim tangente As Double = 8
             Dim angolorad As Double = 8
 
             Dim listavertici(10) As Double
 
             For i = 0 To 4
-                deviazionediAPPOGGIO = angolodeviazione
                 ' Rays sit at 46, 54, 62, 70 and 78 degrees; half the lane width divided by the
                 ' cosine gives the distance along each ray to the lane edge. Example: a 3 m lane
                 ' gives 1.5 / cos(46°) ≈ 2.16 m.
-                asseYPos = 46 + deviazionediAPPOGGIO * i
-                tangente = 8
-                angolorad = 8
+                asseYPos = 46 + angolodeviazione * i
                 'calcolo tan 
                 angolorad = (Math.PI * asseYPos) / 180
                 'calcolo valore altezza other - X fisso
@@ -394,8 +387,6 @@ Partial Public Class Form1
         Dim slope2 As Double = D.Y - C.Y
         Dim slope1_X As Double = B.X - A.X
         Dim slope2_X As Double = D.X - C.X
-        Dim newpoint As New Point(0, 0)
-        Dim nodePoint As New Point
         ' Equal cross products mean the lines are parallel. In that case (0,0) comes back after
         ' the message.
         If slope1 * slope2_X = slope2 * slope1_X Then
@@ -411,26 +402,20 @@ Partial Public Class Form1
         ' y comes from line A-B. That line must not be vertical or slope1_X is zero.
         Dim y As Double = A.Y + (slope1 / slope1_X * (x - A.X))
 
-        nodePoint = New Point(x, y)
-        newpoint = nodePoint
-        Return newpoint
+        Return New Point(x, y)
     End Function
     Private Sub Panel_Paint(sender As Object, e As PaintEventArgs) Handles Panel.Paint
 
         Dim dMidx = Panel.Width / 2
-        Dim dMidy = Panel.Height
-        Dim dMidx2 = Panel.Height
         Dim dMidy2 = Panel.Height
 
         Dim iWidth = Panel.Width
         Dim iHeight = Panel.Height
-        Dim iXCenter = iWidth / 2
-        Dim iYCenter = iHeight / 2
 
-        Dim iBottom = iHeight - 0
+        Dim iBottom = iHeight
         iBottomConst = iBottom
         iVisualCenterXConst = iWidth / 2
-        Dim xc As Double = dMidx2
+        Dim xc As Double = dMidy2
         Dim yc As Double = dMidy2
 
         Dim theta As Double = 0
@@ -455,9 +440,6 @@ Partial Public Class Form1
         End If
         ' Fine algoritmo per prendere le impostazioni correrenti del radar 
         For i As Integer = 1 To 45
-
-            Dim x1 = xc + Math.Cos(theta) * dMidy
-            Dim y1 = yc + Math.Sin(theta) * dMidy
 
             Dim x2 = xc + Math.Cos(theta) * dMidy2
             Dim y2 = yc + Math.Sin(theta) * dMidy2

@@ -307,17 +307,12 @@ Partial Public Class Form1
     End Sub
 
     Public Sub scriviRadarRele(ByVal radarIndex, ByVal azzera)
-        Dim byte1 As Byte
-        byte1 = 0
         Dim byteETS1 As Byte = radarSetts.Rele1RadarByteConf
         Dim byteETS2 As Byte = radarSetts.Rele2RadarByteConf
         Dim byteETS3 As Byte = radarSetts.Rele3RadarByteConf
         Dim byteETSbuz As Byte = radarSetts.EtsBuzRadarByteConf
         Dim byteETSyellow As Byte = radarSetts.EtsYellowLightRadarByteConf
         Dim byteETSred As Byte = radarSetts.EtsRedLightRadarByteConf
-        If azzera Then
-            byte1 = 0
-        End If
 
         Select Case radarIndex
             Case 0

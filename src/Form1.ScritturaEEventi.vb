@@ -112,27 +112,21 @@ Partial Public Class Form1
                 byteHelper = Math.Abs(CInt(RadarRL1R.Checked)) Or Math.Abs(CInt(RadarRL1RT.Checked)) << 1 Or Math.Abs(CInt(RadarRL1Y.Checked)) << 2 Or Math.Abs(CInt(RadarRL1YT.Checked)) << 3
                 radarSetts.Rele1RadarByteConf = byteHelper
 
-                byteHelper = 0
                 byteHelper = Math.Abs(CInt(RadarRL2R.Checked)) Or Math.Abs(CInt(RadarRL2RT.Checked)) << 1 Or Math.Abs(CInt(RadarRL2Y.Checked)) << 2 Or Math.Abs(CInt(RadarRL2YT.Checked)) << 3
                 radarSetts.Rele2RadarByteConf = byteHelper
 
-                byteHelper = 0
                 byteHelper = Math.Abs(CInt(RadarRL3R.Checked)) Or Math.Abs(CInt(RadarRL3RT.Checked)) << 1 Or Math.Abs(CInt(RadarRL3Y.Checked)) << 2 Or Math.Abs(CInt(RadarRL3YT.Checked)) << 3
                 radarSetts.Rele3RadarByteConf = byteHelper
 
-                byteHelper = 0
                 byteHelper = Math.Abs(CInt(RadarBuzR.Checked)) Or Math.Abs(CInt(RadarBuzRT.Checked)) << 1 Or Math.Abs(CInt(RadarBuzY.Checked)) << 2 Or Math.Abs(CInt(RadarBuzYT.Checked)) << 3
                 radarSetts.EtsBuzRadarByteConf = byteHelper
 
-                byteHelper = 0
                 byteHelper = Math.Abs(CInt(RadarRedR.Checked)) Or Math.Abs(CInt(RadarRedRT.Checked)) << 1 Or Math.Abs(CInt(RadarRedY.Checked)) << 2 Or Math.Abs(CInt(RadarRedYT.Checked)) << 3
                 radarSetts.EtsRedLightRadarByteConf = byteHelper
 
-                byteHelper = 0
                 byteHelper = Math.Abs(CInt(RadarYellowR.Checked)) Or Math.Abs(CInt(RadarYellowRT.Checked)) << 1 Or Math.Abs(CInt(RadarYellowY.Checked)) << 2 Or Math.Abs(CInt(RadarYellowYT.Checked)) << 3
                 radarSetts.EtsYellowLightRadarByteConf = byteHelper
 
-                byteHelper = 0
                 byteHelper = Math.Abs(CInt(RadarGreenR.Checked)) Or Math.Abs(CInt(RadarGreenRT.Checked)) << 1 Or Math.Abs(CInt(RadarGreenY.Checked)) << 2 Or Math.Abs(CInt(RadarGreenYT.Checked)) << 3
                 radarSetts.EtsGreenLightRadarByteConf = byteHelper
 
