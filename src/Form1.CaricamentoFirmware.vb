@@ -77,8 +77,8 @@ Partial Public Class Form1
     End Function
     Private Function verify(ByVal firmware As String(), ByVal typeagg As Integer, Optional ByVal nodestring As String = "", Optional ByVal etsdn As Boolean = False) As Integer
         Try
-            Dim buono As Integer
-            Dim flagbuono As Boolean
+            Dim tentativi As Integer
+            Dim rigaOk As Boolean
             Dim incremento As Integer
             ' Images flagged etsdn are read back 32768 bytes higher than their row index gives
             ' (i*256 + 32768).
@@ -92,28 +92,28 @@ Partial Public Class Form1
                     If firmware.Count - i >= 0 Then
                         WaitPanel.showWait("Verifica in corso...", firmware.Count - i, firmware.Count - 1)
                     End If
-                    ' Each row is read up to six times (buono from 5 down to 0), and the
+                    ' Each row is read up to six times (tentativi from 5 down to 0), and the
                     ' comparison ignores case.
-                    buono = 5
-                    flagbuono = False
-                    While flagbuono = False
-                        Dim buonopassato As String = AT.RDW_Command(nodestring & "R97", i * 256 + incremento, firmware(i).Length / 2)
-                        If Not buonopassato.ToUpper <> firmware(i).ToUpper Then
-                            logLines.Add(buonopassato.ToUpper)
-                            flagbuono = True
+                    tentativi = 5
+                    rigaOk = False
+                    While rigaOk = False
+                        Dim rigaLetta As String = AT.RDW_Command(nodestring & "R97", i * 256 + incremento, firmware(i).Length / 2)
+                        If Not rigaLetta.ToUpper <> firmware(i).ToUpper Then
+                            logLines.Add(rigaLetta.ToUpper)
+                            rigaOk = True
                             Exit While
                         End If
                         ' When a row never matches, row 0 is overwritten with 256 bytes of 0xFF
                         ' using the same write command as the load, and -1 is returned.
-                        If buono = 0 And flagbuono = False Then
-                            logLines.Add("***ERR*** " & buonopassato.ToUpper & " ***ERR***")
+                        If tentativi = 0 And rigaOk = False Then
+                            logLines.Add("***ERR*** " & rigaLetta.ToUpper & " ***ERR***")
                             ''VERIFY FAILED
                             If typeagg = 0 Then AT.RDW_Command(nodestring & "F91", New String("F"c, 512), 0, True)
                             If typeagg = 1 Then AT.RDW_Command(nodestring & "F92", New String("F"c, 512), 0, True)
                             logLines.ForEach(AddressOf outputFile.WriteLine)
                             Return -1
                         End If
-                        buono -= 1
+                        tentativi -= 1
                     End While
                 Next
                 logLines.ForEach(AddressOf outputFile.WriteLine)
@@ -255,12 +255,12 @@ Partial Public Class Form1
             enableMe(False)
 
             Dim firmware() As String
-            Dim CarFwOk As Integer
+            Dim TipoFw As Integer
             Dim Fw_BootMode As Integer
             Dim Fw_LoadAns As Integer
             While 1
                 ''''''INIZIALIZZAZIONE
-                CarFwOk = 0
+                TipoFw = 0
                 Fw_BootMode = 0
                 Fw_LoadAns = 0
                 bootwasalreadyon = 0
@@ -268,21 +268,21 @@ Partial Public Class Form1
                 ''''''''''''''''''
                 ''''''CONTROLLO CHECKSUM
                 Dim mainsplit() As String = Split(fwname, "\")
-                Dim filecost As String = ""
+                Dim checksumNome As String = ""
                 Try
                     If Not mainsplit(mainsplit.Length - 1).Contains("@") Then Throw New Exception("lol")
-                    filecost = mainsplit(mainsplit.Length - 1).Substring(mainsplit(mainsplit.Length - 1).IndexOf("@") + 1, 8)
+                    checksumNome = mainsplit(mainsplit.Length - 1).Substring(mainsplit(mainsplit.Length - 1).IndexOf("@") + 1, 8)
                 Catch ex As Exception
-                    filecost = ""
+                    checksumNome = ""
                 End Try
-                If filecost = "" Then
+                If checksumNome = "" Then
                     If Not MessageBox.Show("Impossibile controllare il checksum del file; è possibile proseguire ma è altamente sconsigliato e pericoloso: si rischia di causare danni imprevedibili ed irreparabili alle apparecchiature. Se non si è sicuri NON PROSEGUIRE ed eliminare il file. Eseguire comunque l'aggiornamento?", "", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                         aggiornato = True
                         GoTo exitload
                     End If
 
                 Else
-                    If Not checkaChecksum(fwname, filecost) Then
+                    If Not checkaChecksum(fwname, checksumNome) Then
                         MessageBox.Show("Il file è corrotto, si consiglia di eliminarlo", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         aggiornato = True
                         GoTo exitload
@@ -291,11 +291,11 @@ Partial Public Class Form1
                 ''''''''''''''''''''''
                 ''''''ELAB_FW
                 Dim FwInfo As String = ""
-                CarFwOk = FW_Analyzer(fwname, FwInfo)
-                firmware = Elab_Fw(fwname, CarFwOk)
+                TipoFw = FW_Analyzer(fwname, FwInfo)
+                firmware = Elab_Fw(fwname, TipoFw)
                 WaitPanel.disposeWait()
                 '''''''''''''''''''''''''''''''''
-                If firmware.Count = 0 Or CarFwOk = -1 Then
+                If firmware.Count = 0 Or TipoFw = -1 Then
                     WaitPanel.disposeWait()
                     MessageBox.Show("Errore! Il firmware selezionato non è valido" & IIf(FwInfo.Length > 0, vbLf & FwInfo, ""))
                     aggiornato = True
@@ -307,7 +307,7 @@ Partial Public Class Form1
 
                 ''''''''''''
                 ''definisco fw_boot
-                If CarFwOk = 3 Or CarFwOk = 4 Then Fw_BootMode = 1
+                If TipoFw = 3 Or TipoFw = 4 Then Fw_BootMode = 1
                 ''''''''''''''''''''''''''''''''''
                 bootwasalreadyon = Dev_CheckBootMode(NodeString)
                 If (bootwasalreadyon = -1) Then
@@ -339,7 +339,7 @@ Partial Public Class Form1
                 MsgBox("Caricamento firmware...")
                 ' Fw_BootMode picks the write command: 1 (types 3 and 4) uses F92 with the device
                 ' left out of boot mode, 0 uses F91 in boot mode. Types 2 and 4 set etsdn.
-                Fw_LoadAns = Fw_LoadOnDev(firmware, Fw_BootMode, NodeString, CarFwOk = 2 Or CarFwOk = 4)
+                Fw_LoadAns = Fw_LoadOnDev(firmware, Fw_BootMode, NodeString, TipoFw = 2 Or TipoFw = 4)
                 WaitPanel.disposeWait()
                 If Fw_LoadAns = -1 Then
                     If MessageBox.Show("Aggiornamento firmware fallito, provare di nuovo", "", MessageBoxButtons.RetryCancel) = Windows.Forms.DialogResult.Retry Then

@@ -97,7 +97,7 @@ Partial Public Class Form1
                                   New Point(0, 0)}
 
     Dim hotkeyE = False
-    Dim HotkeyM = False
+    Dim hotkeyM = False
 
     Public Sub New()
         InitializeComponent()
@@ -294,8 +294,8 @@ Partial Public Class Form1
 
             Dim angolodeviazione As Double = 8
 
-            Dim asseYPos As Double = 46
-            Dim tangente As Double = 8
+            Dim angoloGradi As Double = 46
+            Dim distanzaBordo As Double = 8
             Dim angolorad As Double = 8
 
             Dim listavertici(10) As Double
@@ -304,13 +304,13 @@ Partial Public Class Form1
                 ' Rays sit at 46, 54, 62, 70 and 78 degrees; half the lane width divided by the
                 ' cosine gives the distance along each ray to the lane edge. Example: a 3 m lane
                 ' gives 1.5 / cos(46°) ≈ 2.16 m.
-                asseYPos = 46 + angolodeviazione * i
+                angoloGradi = 46 + angolodeviazione * i
                 'calcolo tan 
-                angolorad = (Math.PI * asseYPos) / 180
+                angolorad = (Math.PI * angoloGradi) / 180
                 'calcolo valore altezza other - X fisso
 
-                tangente = medialarghezza / Math.Cos(angolorad)
-                listavertici(i) = tangente
+                distanzaBordo = medialarghezza / Math.Cos(angolorad)
+                listavertici(i) = distanzaBordo
 
             Next i
 
@@ -370,10 +370,10 @@ Partial Public Class Form1
 
         For Each element As System.Drawing.Point In verticesList
             Dim dataref As System.Drawing.Point = element
-            Dim dist As Single = DistanceBetween(iVisualCenterXConst, iBottomConst, dataref.X, dataref.Y)
-            Dim querace As Double = linesList(index)._lenght
-            MsgBox(dist & " a confronto con " & querace)
-            Dim quanto As Double = querace / dist
+            Dim dist As Single = DistanceBetween(iVisualCenterX, iVisualBottom, dataref.X, dataref.Y)
+            Dim lunghezzaRaggio As Double = linesList(index)._lenght
+            MsgBox(dist & " a confronto con " & lunghezzaRaggio)
+            Dim quanto As Double = lunghezzaRaggio / dist
             MsgBox("scriverei " & 255 * quanto)
             index += 1
         Next
@@ -413,8 +413,8 @@ Partial Public Class Form1
         Dim iHeight = Panel.Height
 
         Dim iBottom = iHeight
-        iBottomConst = iBottom
-        iVisualCenterXConst = iWidth / 2
+        iVisualBottom = iBottom
+        iVisualCenterX = iWidth / 2
         Dim xc As Double = dMidy2
         Dim yc As Double = dMidy2
 
@@ -493,7 +493,7 @@ Partial Public Class Form1
                                   verticesList(8),
                                   verticesList(9),
                                   verticesList(10),
-                                  New Point(iVisualCenterXConst, iBottomConst)}
+                                  New Point(iVisualCenterX, iVisualBottom)}
         Dim YellowVerticesArray() As Point = {yellowVerticesList(0),
                                      yellowVerticesList(1),
                                      yellowVerticesList(2),
@@ -505,7 +505,7 @@ Partial Public Class Form1
                                      yellowVerticesList(8),
                                      yellowVerticesList(9),
                                      yellowVerticesList(10),
-                                     New Point(iVisualCenterXConst, iBottomConst)}
+                                     New Point(iVisualCenterX, iVisualBottom)}
         Dim brushGialla As New SolidBrush(Color.Yellow)
         Dim Brush As New SolidBrush(Color.Red)
         ' Yellow is filled first so the red zone is painted over it.
@@ -549,13 +549,13 @@ Partial Public Class Form1
                 If iPntIntersection.Y < Panel.Height Then
                     ' The 6 is added for half the handle size. The stored value is the pixel
                     ' distance from the bottom centre.
-                    redVerticesLength(index) = DistanceBetween(iVisualCenterXConst, iBottomConst, iPntIntersection.X, iPntIntersection.Y) + 6 '(1/2 larghezza puntino) 
+                    redVerticesLength(index) = DistanceBetween(iVisualCenterX, iVisualBottom, iPntIntersection.X, iPntIntersection.Y) + 6 '(1/2 larghezza puntino) 
                     verticesList(index) = iPntIntersection
                     Panel.Invalidate()
                 End If
             ElseIf m_DraggingHandleColor = 1 Then
                 If iPntIntersection.Y < Panel.Height Then
-                    yellowVerticesLength(index) = DistanceBetween(iVisualCenterXConst, iBottomConst, iPntIntersection.X, iPntIntersection.Y) + 6
+                    yellowVerticesLength(index) = DistanceBetween(iVisualCenterX, iVisualBottom, iPntIntersection.X, iPntIntersection.Y) + 6
 
                     yellowVerticesList(index) = iPntIntersection
                     Panel.Invalidate()

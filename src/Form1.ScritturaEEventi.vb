@@ -261,19 +261,19 @@ Partial Public Class Form1
 #Region "TAB RADAR : combobox radar"
 
     Private Sub ComboBoxAttivaRadar_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxAttivaRadar.SelectedIndexChanged
-        Dim radaractoff As Boolean
+        Dim radarAttivo As Boolean
         ' Any item other than exactly "OFF" enables the groups.
-        radaractoff = Not (ComboBoxAttivaRadar.SelectedItem = "OFF")
-        GroupBox40.Enabled = radaractoff
-        GroupBox38.Enabled = radaractoff
-        GroupBox36.Enabled = radaractoff
+        radarAttivo = Not (ComboBoxAttivaRadar.SelectedItem = "OFF")
+        GroupBox40.Enabled = radarAttivo
+        GroupBox38.Enabled = radarAttivo
+        GroupBox36.Enabled = radarAttivo
         touched = True
     End Sub
 
     Private Sub ComboBoxSwitchCorsia_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxSwitchCorsia.SelectedIndexChanged
-        Dim radarswitchoff As Boolean
-        radarswitchoff = Not (ComboBoxSwitchCorsia.SelectedItem = "OFF")
-        Button3.Enabled = radarswitchoff
+        Dim switchAttivo As Boolean
+        switchAttivo = Not (ComboBoxSwitchCorsia.SelectedItem = "OFF")
+        Button3.Enabled = switchAttivo
         touched = True
     End Sub
 
@@ -298,13 +298,13 @@ Partial Public Class Form1
         If (m_DraggingHandle = -1) Or ((e.Y + 5) > Panel.Height) Or Not CheckBoxEditRadar.Checked Then Exit Sub
         If m_DraggingHandleColor = 0 Then
             ' The distance plus 12, divided by 25, is shown. A distance of 88 gives 100 / 25 = 4.
-            LabelDebugCoords.Text = "m: " & (DistanceBetween(iVisualCenterXConst, iBottomConst, e.X, e.Y) + 12) / 25
+            LabelDebugCoords.Text = "m: " & (DistanceBetween(iVisualCenterX, iVisualBottom, e.X, e.Y) + 12) / 25
             ' Red vertices live in verticesList. Yellow ones use yellowVerticesList.
             verticesList(m_DraggingHandle) = New System.Drawing.Point(e.X, e.Y)
             touched = True
             Panel.Invalidate()
         ElseIf m_DraggingHandleColor = 1 Then
-            LabelDebugCoords.Text = "m:" & (DistanceBetween(iVisualCenterXConst, iBottomConst, e.X, e.Y) + 12) / 25
+            LabelDebugCoords.Text = "m:" & (DistanceBetween(iVisualCenterX, iVisualBottom, e.X, e.Y) + 12) / 25
             yellowVerticesList(m_DraggingHandle) = New System.Drawing.Point(e.X, e.Y)
             touched = True
             Panel.Invalidate()
@@ -442,12 +442,12 @@ Partial Public Class Form1
         ' Ctrl+Alt+E and Ctrl+Alt+M each set a flag that stays set across other key presses, in
         ' either order. Ctrl+Alt+P then prompts only when both are set.
         If e.Control And e.Alt And e.KeyCode = Keys.E Then hotkeyE = True
-        If e.Control And e.Alt And e.KeyCode = Keys.M Then HotkeyM = True
+        If e.Control And e.Alt And e.KeyCode = Keys.M Then hotkeyM = True
 
-        If e.Control And e.Alt And hotkeyE And HotkeyM And e.KeyCode = Keys.P Then
+        If e.Control And e.Alt And hotkeyE And hotkeyM And e.KeyCode = Keys.P Then
             ' Both flags are cleared before the prompt, so a wrong or cancelled entry needs E and
             ' M pressed again.
-            hotkeyE = False : HotkeyM = False
+            hotkeyE = False : hotkeyM = False
 
             chiediPassword()
 

@@ -14,10 +14,10 @@ Partial Public Class Form1
     ' Keep track of the handle we are dragging.
 
     ''' <summary>
-    ''' Despite the suffix these are ordinary Object fields, not Const declarations. Any code in
-    ''' the class can reassign them, and they hold Nothing until something does.
+    ''' The lane panel's bottom edge and centre x as of the last paint, where the zone's rays
+    ''' start. They hold Nothing until the first paint.
     ''' </summary>
-    Dim iBottomConst, iVisualCenterXConst
+    Dim iVisualBottom, iVisualCenterX
 
     Private components As System.ComponentModel.IContainer
     Friend WithEvents ButtonLeggiCorsia As System.Windows.Forms.Button
