@@ -11,14 +11,14 @@ Partial Public Class Form1
 
         Public Sub loadRadars()
             distanze.loadNormalModeParametri()
-            ' CStr of a hex literal gives its decimal text, so &H8BA is sent as "2234".
+            ' The address goes out as decimal text, so &H8BA is sent as "2234".
             ' loadRadars, saveRadars and writeString must all use the same four addresses for each
             ' radar.
-            radarA.byteConfAttivazione._stringa = AT.RDW_Command("R08", CStr(&H8BA), "", False, False, "", 3000, -1)  'attivazioni radarA
-            radarA.byteConfSwitch._stringa = AT.RDW_Command("R08", CStr(&H8E6), "", False, False, "", 3000, -1) 'switch radarA
+            radarA.byteConfAttivazione._stringa = AT.RDW_Command("R08", &H8BA, "", False, False, "", 3000, -1)  'attivazioni radarA
+            radarA.byteConfSwitch._stringa = AT.RDW_Command("R08", &H8E6, "", False, False, "", 3000, -1) 'switch radarA
             radarA.loadProfili()
-            radarB.byteConfAttivazione._stringa = AT.RDW_Command("R08", CStr(&H8BE), "", False, False, "", 3000, -1) 'attivazioni radarB
-            radarB.byteConfSwitch._stringa = AT.RDW_Command("R08", CStr(&H8EA), "", False, False, "", 3000, -1) 'switch radarB
+            radarB.byteConfAttivazione._stringa = AT.RDW_Command("R08", &H8BE, "", False, False, "", 3000, -1) 'attivazioni radarB
+            radarB.byteConfSwitch._stringa = AT.RDW_Command("R08", &H8EA, "", False, False, "", 3000, -1) 'switch radarB
             radarB.loadProfili()
         End Sub
 
@@ -26,13 +26,13 @@ Partial Public Class Form1
             radarA.saveProfili()
 
             '1: inviare parametri principali di RadarA
-            AT.RDW_Command("W08", CStr(&H8BA), radarA.byteConfAttivazione._stringa, False, False, "", 3000, -1)
-            AT.RDW_Command("W08", CStr(&H8E6), radarA.byteConfSwitch._stringa, False, False, "", 3000, -1)
+            AT.RDW_Command("W08", &H8BA, radarA.byteConfAttivazione._stringa, False, False, "", 3000, -1)
+            AT.RDW_Command("W08", &H8E6, radarA.byteConfSwitch._stringa, False, False, "", 3000, -1)
 
             radarB.saveProfili()
             '4: inviare parametri principali di RadarB
-            AT.RDW_Command("W08", CStr(&H8BE), radarB.byteConfAttivazione._stringa, False, False, "", 3000, -1)
-            AT.RDW_Command("W08", CStr(&H8EA), radarB.byteConfSwitch._stringa, False, False, "", 3000, -1)
+            AT.RDW_Command("W08", &H8BE, radarB.byteConfAttivazione._stringa, False, False, "", 3000, -1)
+            AT.RDW_Command("W08", &H8EA, radarB.byteConfSwitch._stringa, False, False, "", 3000, -1)
 
             ' Sent only after every W08 write, so the commit to permanent memory covers both
             ' radars. writeString skips this step.
@@ -45,11 +45,11 @@ Partial Public Class Form1
         ''' </summary>
         Public Sub writeString()
             '1: inviare parametri principali di RadarA
-            AT.RDW_Command("W08", CStr(&H8BA), radarA.byteConfAttivazione._stringa, False, False, "", 3000, -1)
-            AT.RDW_Command("W08", CStr(&H8E6), radarA.byteConfSwitch._stringa, False, False, "", 3000, -1)
+            AT.RDW_Command("W08", &H8BA, radarA.byteConfAttivazione._stringa, False, False, "", 3000, -1)
+            AT.RDW_Command("W08", &H8E6, radarA.byteConfSwitch._stringa, False, False, "", 3000, -1)
             '4: inviare parametri principali di RadarB
-            AT.RDW_Command("W08", CStr(&H8BE), radarB.byteConfAttivazione._stringa, False, False, "", 3000, -1)
-            AT.RDW_Command("W08", CStr(&H8EA), radarB.byteConfSwitch._stringa, False, False, "", 3000, -1)
+            AT.RDW_Command("W08", &H8BE, radarB.byteConfAttivazione._stringa, False, False, "", 3000, -1)
+            AT.RDW_Command("W08", &H8EA, radarB.byteConfSwitch._stringa, False, False, "", 3000, -1)
         End Sub
 
     End Class
